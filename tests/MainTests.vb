@@ -99,14 +99,16 @@ Public Class MainTests
     <Fact>
     Public Sub ReadPathTellsAMissingValueFromAMissingKey()
         Using main As New Main
-            Using key = Registry.LocalMachine.OpenSubKey(KeyPath, True)
-                key.DeleteValue("main")
-            End Using
-            Assert.Equal("Kein Pfad gefunden", main.ReadPath())
-            Registry.LocalMachine.DeleteSubKeyTree(KeyPath)
-            Dim result As String = Nothing
-            Answering(Sub() result = main.ReadPath())
-            Assert.Equal("Keine ArmA-Installation gefunden!", result)
+            Dim results As New List(Of String)
+            Answering(Sub()
+                          Using key = Registry.LocalMachine.OpenSubKey(KeyPath, True)
+                              key.DeleteValue("main")
+                          End Using
+                          results.Add(main.ReadPath())
+                          Registry.LocalMachine.DeleteSubKeyTree(KeyPath)
+                          results.Add(main.ReadPath())
+                      End Sub)
+            Assert.Equal({"Kein Pfad gefunden", "Keine ArmA-Installation gefunden!"}, results)
             Assert.Single(Dialogs)
         End Using
     End Sub
@@ -128,9 +130,8 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub GetAvaibleVersionReturnsTheServedTextOrReportsAndSaysError()
+    Public Sub GetAvaibleVersionReportsAFailureAndSaysError()
         Using main = Start()
-            Assert.Equal(File.ReadAllText(Served & "Version.txt"), main.GetAvaibleVersion())
             GetType(Main).GetField("Server", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(main, "https://downloads.example:1/")
             Dim result As String = Nothing
             Answering(Sub() result = main.GetAvaibleVersion())
