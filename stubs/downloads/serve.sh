@@ -7,7 +7,7 @@ here=$(cd "$(dirname "$0")" && pwd)
 pki="${XDG_CACHE_HOME:-$HOME/.cache}/gallezo-pki"
 mkdir -p "$pki" && cd "$pki"
 if [ ! -f keyandcert.pem ]; then
-  openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=GalleZo test CA" -keyout ca.key -out ca.crt
+  openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=GalleZo test CA $(date +%s)" -keyout ca.key -out ca.crt
   openssl req -newkey rsa:2048 -nodes -subj "/CN=downloads.example" -keyout server.key -out server.csr
   echo "subjectAltName=DNS:downloads.example" > san.ext
   openssl x509 -req -in server.csr -CA ca.crt -CAkey ca.key -CAcreateserial -days 3650 -extfile san.ext -out server.crt
