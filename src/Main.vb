@@ -192,12 +192,14 @@ Public Class Main
             VersionClient.Headers.Add("user-agent", "Mozilla/4.0 (compatible; MSIE 6.0; Windows NT 5.2; .NET CLR 1.0.3705;)")
             ' The whole body of Version.txt is returned unchanged, including any trailing line
             ' break.
-            Dim extractVersion As New IO.StreamReader(VersionClient.OpenRead(VersionUrl))
-            ' Reset once the response stream is open, so later connections stop using the
-            ' callback.
-            ServerCertificateValidationCallback = Nothing
+            ' Closing the reader closes the response stream and frees the connection.
+            Using extractVersion As New IO.StreamReader(VersionClient.OpenRead(VersionUrl))
+                ' Reset once the response stream is open, so later connections stop using the
+                ' callback.
+                ServerCertificateValidationCallback = Nothing
 
-            Return extractVersion.ReadToEnd()
+                Return extractVersion.ReadToEnd()
+            End Using
         Catch ex As Exception
             ExBase.Track(ex, True, False)
             ' On any failure the label reads "Verfügbare Mod-Version: error".
@@ -231,6 +233,12 @@ Public Class Main
     End Sub
 
     Private Sub _DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
+        ' A failed or cancelled download leaves no valid file: its error is reported instead of success.
+        If e.Error IsNot Nothing Then
+            ExBase.Track(e.Error, True, False)
+            InstallBtn.Enabled = True
+            Return
+        End If
         DownloadPgb.Value = 100
         InstallBtn.Enabled = True
         MsgBox("Download-test erfolgreich! Der Mod ist in: " + vbCrLf + My.Computer.FileSystem.CurrentDirectory + "\@Mod.zip")
@@ -245,8 +253,9 @@ Public Class Main
     Public Sub setCulture(ByVal localcode As String)
         System.Diagnostics.Debug.Print("SSL_Language." + localcode)
         ' The base name is built from the culture code, e.g. "de-DE" gives "SSL_Language.de-DE". A
-        ' missing resource makes GetString throw, which the Try in Form1_Load catches.
+        ' culture without embedded texts keeps the current ones, so the rest of Form1_Load still runs.
         Dim resman As New Resources.ResourceManager("SSL_Language." + localcode, GetType(Main).Assembly)
+        If GetType(Main).Assembly.GetManifestResourceInfo("SSL_Language." + localcode + ".resources") Is Nothing Then Exit Sub
 
         Install.Text = resman.GetString("_Install")
         Website.Text = resman.GetString("_Website")

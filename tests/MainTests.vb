@@ -81,18 +81,18 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub SetCultureReadsItsTextsAndACultureWithoutTextsIsReported()
+    Public Sub SetCultureReadsItsTextsAndACultureWithoutTextsKeepsTheCurrentOnes()
         Using main As New Main
             main.setCulture("en-US")
             main.setCulture("de-DE")
             Assert.Equal("Installieren & Einstellungen", main.Install.Text)
             Assert.Equal("Webseite", main.Website.Text)
-            Assert.ThrowsAny(Of System.Resources.MissingManifestResourceException)(Sub() main.setCulture("fr-FR"))
         End Using
         Settings.SprachSettings = "fr-FR"
         Using main = Start()
-            Assert.Single(Dialogs)
-            Assert.Equal("", main.ArmAPath.Text)
+            Assert.Empty(Dialogs)
+            Assert.Equal("Installieren & Einstellungen", main.Install.Text)
+            Assert.Equal("/opt/arma3", main.ArmAPath.Text)
         End Using
     End Sub
 
@@ -141,20 +141,29 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub InstallDownloadsTheModIntoTheCurrentFolder()
+    Public Sub InstallDownloadsTheModIntoTheCurrentFolderAndReportsAFailedDownload()
         Dim target = Path.Combine(Environment.CurrentDirectory, "@Mod.zip")
         File.Delete(target)
         Using main = Start()
             main.Tabcontrol.SelectTab(main.Install)
-            Answering(Sub()
-                          main.InstallBtn.PerformClick()
-                          Assert.False(main.InstallBtn.Enabled)
-                          Dim deadline = Date.Now.AddSeconds(20)
-                          While Not main.InstallBtn.Enabled AndAlso Date.Now < deadline
-                              Application.DoEvents()
-                              Thread.Sleep(20)
-                          End While
-                      End Sub)
+            Dim install = Sub()
+                              main.InstallBtn.PerformClick()
+                              Assert.False(main.InstallBtn.Enabled)
+                              Dim deadline = Date.Now.AddSeconds(20)
+                              While Not main.InstallBtn.Enabled AndAlso Date.Now < deadline
+                                  Application.DoEvents()
+                                  Thread.Sleep(20)
+                              End While
+                          End Sub
+            Dim modUrl = GetType(Main).GetField("ModUrl", BindingFlags.NonPublic Or BindingFlags.Instance)
+            modUrl.SetValue(main, "https://downloads.example/testfiles/missing.zip")
+            Answering(install)
+            Assert.Equal({"Geben Sie Details zu dem Fehler"}, Dialogs)
+            Assert.Equal(0, main.DownloadPgb.Value)
+            Assert.True(main.InstallBtn.Enabled)
+            Dialogs.Clear()
+            modUrl.SetValue(main, "https://downloads.example/testfiles/@mod.zip")
+            Answering(install)
             Assert.Equal(File.ReadAllBytes(Served & "@mod.zip"), File.ReadAllBytes(target))
             Assert.Equal(100, main.DownloadPgb.Value)
             Assert.True(main.InstallBtn.Enabled)
