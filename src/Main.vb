@@ -116,7 +116,7 @@ Public Class Main
         InfoLink1.BorderSides = ToolStripStatusLabelBorderSides.All
     End Sub
 
-    Private Sub ToolStripStatusLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoLink2.Click
+    Private Sub InfoLink2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoLink2.Click
         Tabcontrol.SelectTab(2)
     End Sub
 
