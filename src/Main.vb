@@ -193,12 +193,12 @@ Public Class Main
             ' The whole body of Version.txt is returned unchanged, including any trailing line
             ' break.
             ' Closing the reader closes the response stream and frees the connection.
-            Using extractVersion As New IO.StreamReader(VersionClient.OpenRead(VersionUrl))
+            Using VersionReader As New IO.StreamReader(VersionClient.OpenRead(VersionUrl))
                 ' Reset once the response stream is open, so later connections stop using the
                 ' callback.
                 ServerCertificateValidationCallback = Nothing
 
-                Return extractVersion.ReadToEnd()
+                Return VersionReader.ReadToEnd()
             End Using
         Catch ex As Exception
             ExBase.Track(ex, True, False)
