@@ -17,7 +17,7 @@ Public Class Main
     '##############################################'
 
     'Var für den Bugreporter
-    Dim ExBase As New ExceptionBase.ExceptionBase("", 1, Me.ProductVersion.ToString, My.Resources.bug)
+    Dim ExBase As New ExceptionBase.ExceptionBase("", 1, Me.ProductVersion, My.Resources.bug)
 
     'Var für automatischen Server
     Private ReadOnly Mcredits As String = "Tom A. (alias Falke)" + vbCrLf + "Lars E. (alias Nebel/Wolke)" + vbCrLf + "Kai R. (alias Blitz)" + vbCrLf + "Ole S." + vbCrLf + "Finn D. (alias Sturm)"
@@ -158,10 +158,7 @@ Public Class Main
 
     Private Sub ChoosePath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChoosePath.Click
         Try
-            Dim DiagResult As DialogResult
-            DiagResult = FolderBrowserDialog1.ShowDialog()
-
-            Select Case DiagResult
+            Select Case FolderBrowserDialog1.ShowDialog()
                 Case Windows.Forms.DialogResult.OK
                     ' Only OK changes the path. Cancelling leaves the current text and setting as
                     ' they are.
